@@ -53,7 +53,7 @@ Public Class pertanyaan
 
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        menu_help.Show()
+        petunjuk.Show()
     End Sub
 
     Private Sub pertanyaan_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -71,6 +71,7 @@ Partial Class petunjuk
         Me.PictureBox1.Size = New System.Drawing.Size(280, 190)
         Me.PictureBox1.TabIndex = 12
         Me.PictureBox1.TabStop = False
+        Me.PictureBox1.WaitOnLoad = True
         '
         'PictureBox2
         '
