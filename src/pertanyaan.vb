@@ -99,6 +99,11 @@ Public Class pertanyaan
                     Label2.Text = Ds_solusi1.solusi.Rows(j).Item(2).ToString
                     RadioButton1.Text = Ds_solusi1.solusi.Rows(j).Item(3).ToString
                     RadioButton2.Text = Ds_solusi1.solusi.Rows(j).Item(4).ToString
+                    ' As in Button4_Click, an answer marked "kosong" is hidden and any other is shown.
+                    RadioButton1.Enabled = RadioButton1.Text <> "kosong"
+                    RadioButton1.Visible = RadioButton1.Enabled
+                    RadioButton2.Enabled = RadioButton2.Text <> "kosong"
+                    RadioButton2.Visible = RadioButton2.Enabled
                 End If
             Next
 
@@ -382,13 +387,15 @@ Public Class pertanyaan
 
                         ' The text "kosong" in column 3 or 4 means the step offers no such answer.
                         ' The radio button is disabled and hidden rather than given that text as a
-                        ' choice. Nothing in this form shows it again.
+                        ' choice. A step that offers the answer shows it again.
                         If Ds_solusi1.solusi.Rows(j).Item(3).ToString = "kosong" Then
                             RadioButton1.Text = Ds_solusi1.solusi.Rows(j).Item(3).ToString
                             RadioButton1.Enabled = False
                             RadioButton1.Hide()
                         Else
                             RadioButton1.Text = Ds_solusi1.solusi.Rows(j).Item(3).ToString
+                            RadioButton1.Enabled = True
+                            RadioButton1.Show()
                         End If
 
                         If Ds_solusi1.solusi.Rows(j).Item(4).ToString = "kosong" Then
@@ -397,6 +404,8 @@ Public Class pertanyaan
                             RadioButton2.Hide()
                         Else
                             RadioButton2.Text = Ds_solusi1.solusi.Rows(j).Item(4).ToString
+                            RadioButton2.Enabled = True
+                            RadioButton2.Show()
                         End If
                     End If
                 Next

@@ -68,6 +68,35 @@ Public Class PertanyaanTests
     End Sub
 
     <Fact>
+    Sub AnAnswerHiddenAtAOneAnswerStepShowsAgainAtATwoAnswerStep()
+        ' The data is given a step with one answer: state 3 offers only Tidak, which leads to state 2.
+        Dim file As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "db_solusi.xml")
+        Dim original As String = IO.File.ReadAllText(file)
+        Dim database As New DataSet()
+        database.ReadXml(file)
+        Dim row As DataRow = database.Tables("solusi").Select("state = 3")(0)
+        row("iya") = "kosong"
+        row("next_tidak") = 2
+        database.WriteXml(file, XmlWriteMode.WriteSchema)
+        Try
+            Dim wizard As PELDAREL.pertanyaan = Mulai()
+            Answer(wizard, wizard.RadioButton2)
+            Assert.False(wizard.RadioButton1.Visible)
+
+            wizard.Button5.PerformClick()
+            Assert.Equal("Daya Listrik", wizard.Label1.Text)
+            Assert.True(wizard.RadioButton1.Visible AndAlso wizard.RadioButton1.Enabled)
+
+            Answer(wizard, wizard.RadioButton2)
+            Answer(wizard, wizard.RadioButton2)
+            Assert.Equal("Bunyi Beep", wizard.Label1.Text)
+            Assert.True(wizard.RadioButton1.Visible AndAlso wizard.RadioButton1.Enabled)
+        Finally
+            IO.File.WriteAllText(file, original)
+        End Try
+    End Sub
+
+    <Fact>
     Sub MulaiAfterSelesaiOpensAFreshWizardAtTheFirstQuestion()
         Dim first As PELDAREL.pertanyaan = Mulai()
         Answer(first, first.RadioButton2)
