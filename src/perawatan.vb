@@ -13,7 +13,7 @@ Public Class perawatan
     ''' it. Only presses on the form surface itself start a drag, not presses on its labels or
     ''' pictures.
     ''' </summary>
-    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub perawatan_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         If e.Button = MouseButtons.Left Then
             IsFormBeingDragged = True
             MouseDownX = e.X
@@ -21,13 +21,13 @@ Public Class perawatan
         End If
     End Sub
 
-    Private Sub Form1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
+    Private Sub perawatan_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
         If e.Button = MouseButtons.Left Then
             IsFormBeingDragged = False
         End If
     End Sub
 
-    Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
+    Private Sub perawatan_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
         If IsFormBeingDragged Then
             Dim temp As Point = New Point
             temp.X = Me.Location.X + (e.X - MouseDownX)

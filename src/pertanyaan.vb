@@ -12,7 +12,7 @@ Public Class pertanyaan
     ''' The form has no border, so it is dragged by pressing the left button on its own surface.
     ''' Presses on child controls do not reach these handlers.
     ''' </summary>
-    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub pertanyaan_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         If e.Button = MouseButtons.Left Then
             IsFormBeingDragged = True
             MouseDownX = e.X
@@ -20,13 +20,13 @@ Public Class pertanyaan
         End If
     End Sub
 
-    Private Sub Form1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
+    Private Sub pertanyaan_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
         If e.Button = MouseButtons.Left Then
             IsFormBeingDragged = False
         End If
     End Sub
 
-    Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
+    Private Sub pertanyaan_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
         If IsFormBeingDragged Then
             Dim tempPoint As Point
             ' e.X and e.Y are relative to the form, so the offset from the press point is added to
