@@ -73,12 +73,12 @@ Public Class perawatan
             ' either way.
             If home.Enabled = True Then
                 Dim Counter As Integer
-                Dim getfiltered As Integer = 1
+                Dim state As Integer = 1
                 With Ds_perawatan1
                     OleDbDataAdapter1.Fill(Ds_perawatan1)
                     For Counter = 0 To .perawatan.Rows.Count - 1
                         ' State 1 is the first tip.
-                        If getfiltered = CDbl(Ds_perawatan1.perawatan.Rows(Counter).Item(0).ToString) Then
+                        If state = CDbl(Ds_perawatan1.perawatan.Rows(Counter).Item(0).ToString) Then
                             Label1.Text = Ds_perawatan1.perawatan.Rows(Counter).Item(1).ToString
                             Label2.Text = Ds_perawatan1.perawatan.Rows(Counter).Item(2).ToString
                         End If
@@ -98,24 +98,24 @@ Public Class perawatan
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Dim Counter As Integer
-        Dim getfiltered As Integer
+        Dim state As Integer
         With Ds_perawatan1
             OleDbDataAdapter1.Fill(Ds_perawatan1)
             For Counter = 0 To .perawatan.Rows.Count - 1
                 ' The current step is found by matching the shown tip text, not by state. If two
                 ' rows share the same tips2 text, the last one wins. Item indexes follow the
                 ' column order state, tips1, tips2, next, back.
-                If Label2.Text = Ds_perawatan1.perawatan.Rows(Counter).Item(2).ToString Then getfiltered = Ds_perawatan1.perawatan.Rows(Counter).Item(4).ToString
+                If Label2.Text = Ds_perawatan1.perawatan.Rows(Counter).Item(2).ToString Then state = Ds_perawatan1.perawatan.Rows(Counter).Item(4).ToString
             Next
             For Counter = 0 To .perawatan.Rows.Count - 1
-                If getfiltered = CDbl(Ds_perawatan1.perawatan.Rows(Counter).Item(0).ToString) Then
+                If state = CDbl(Ds_perawatan1.perawatan.Rows(Counter).Item(0).ToString) Then
                     Label1.Text = Ds_perawatan1.perawatan.Rows(Counter).Item(1).ToString
                     Label2.Text = Ds_perawatan1.perawatan.Rows(Counter).Item(2).ToString
                 End If
             Next
-            ' getfiltered stays 0 when back is 0 or no row matches the shown text. In that case
+            ' state stays 0 when back is 0 or no row matches the shown text. In that case
             ' the picture is kept and home is shown.
-            If getfiltered = 0 Then
+            If state = 0 Then
             Else
                 pic1.Visible = False
                 pic2.Visible = False
@@ -131,34 +131,34 @@ Public Class perawatan
                 pic12.Visible = False
                 pic13.Visible = False
             End If
-            If getfiltered = 1 Then
+            If state = 1 Then
                 pic1.Visible = True
-            ElseIf getfiltered = 2 Then
+            ElseIf state = 2 Then
                 pic2.Visible = True
-            ElseIf getfiltered = 3 Then
+            ElseIf state = 3 Then
                 pic3.Visible = True
-            ElseIf getfiltered = 4 Then
+            ElseIf state = 4 Then
                 pic4.Visible = True
-            ElseIf getfiltered = 5 Then
+            ElseIf state = 5 Then
                 pic5.Visible = True
-            ElseIf getfiltered = 6 Then
+            ElseIf state = 6 Then
                 pic6.Visible = True
-            ElseIf getfiltered = 7 Then
+            ElseIf state = 7 Then
                 pic7.Visible = True
-            ElseIf getfiltered = 8 Then
+            ElseIf state = 8 Then
                 pic8.Visible = True
-            ElseIf getfiltered = 9 Then
+            ElseIf state = 9 Then
                 pic9.Visible = True
-            ElseIf getfiltered = 10 Then
+            ElseIf state = 10 Then
                 pic10.Visible = True
-            ElseIf getfiltered = 11 Then
+            ElseIf state = 11 Then
                 pic12.Visible = True
-            ElseIf getfiltered = 12 Then
+            ElseIf state = 12 Then
                 pic11.Visible = True
-            ElseIf getfiltered = 13 Then
+            ElseIf state = 13 Then
                 pic13.Visible = True
             End If
-            If getfiltered = 0 Then
+            If state = 0 Then
                 home.Show()
             End If
         End With
@@ -196,16 +196,16 @@ Public Class perawatan
             home.Show()
         Else
             Dim Counter As Integer
-            Dim getfiltered As Integer
+            Dim state As Integer
         With Ds_perawatan1
             OleDbDataAdapter1.Fill(Ds_perawatan1)
             For Counter = 0 To .perawatan.Rows.Count - 1
                 ' next and back must hold integers. An empty value becomes an empty string, which
                 ' cannot convert to Integer.
-                If Label2.Text = Ds_perawatan1.perawatan.Rows(Counter).Item(2).ToString Then getfiltered = Ds_perawatan1.perawatan.Rows(Counter).Item(3).ToString
+                If Label2.Text = Ds_perawatan1.perawatan.Rows(Counter).Item(2).ToString Then state = Ds_perawatan1.perawatan.Rows(Counter).Item(3).ToString
             Next
             For Counter = 0 To .perawatan.Rows.Count - 1
-                If getfiltered = CDbl(Ds_perawatan1.perawatan.Rows(Counter).Item(0).ToString) Then
+                If state = CDbl(Ds_perawatan1.perawatan.Rows(Counter).Item(0).ToString) Then
                     Label1.Text = Ds_perawatan1.perawatan.Rows(Counter).Item(1).ToString
                     Label2.Text = Ds_perawatan1.perawatan.Rows(Counter).Item(2).ToString
                 End If
@@ -224,31 +224,31 @@ Public Class perawatan
             pic12.Visible = False
             pic13.Visible = False
 
-            If getfiltered = 1 Then
+            If state = 1 Then
                 pic1.Visible = True
-            ElseIf getfiltered = 2 Then
+            ElseIf state = 2 Then
                 pic2.Visible = True
-            ElseIf getfiltered = 3 Then
+            ElseIf state = 3 Then
                 pic3.Visible = True
-            ElseIf getfiltered = 4 Then
+            ElseIf state = 4 Then
                 pic4.Visible = True
-            ElseIf getfiltered = 5 Then
+            ElseIf state = 5 Then
                 pic5.Visible = True
-            ElseIf getfiltered = 6 Then
+            ElseIf state = 6 Then
                 pic6.Visible = True
-            ElseIf getfiltered = 7 Then
+            ElseIf state = 7 Then
                 pic7.Visible = True
-            ElseIf getfiltered = 8 Then
+            ElseIf state = 8 Then
                 pic8.Visible = True
-            ElseIf getfiltered = 9 Then
+            ElseIf state = 9 Then
                 pic9.Visible = True
-            ElseIf getfiltered = 10 Then
+            ElseIf state = 10 Then
                 pic10.Visible = True
-            ElseIf getfiltered = 11 Then
+            ElseIf state = 11 Then
                 pic12.Visible = True
-            ElseIf getfiltered = 12 Then
+            ElseIf state = 12 Then
                 pic11.Visible = True
-            ElseIf getfiltered = 13 Then
+            ElseIf state = 13 Then
                 pic13.Visible = True
             End If
 

@@ -52,14 +52,14 @@ Public Class petunjuk
 
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
         If Opacity >= 1 Then
-            Dim def As Integer = 1
+            Dim state As Integer = 1
             With Ds_petunjuk1
                 OleDbDataAdapter1.Fill(Ds_petunjuk1)
                 Dim i As Integer
                 For i = 0 To .petunjuk.Rows.Count - 1
                     ' Comparing an Integer with a string converts the cell, so a non-numeric state
                     ' throws here.
-                    If def = .petunjuk.Rows(i).Item(0).ToString() Then
+                    If state = .petunjuk.Rows(i).Item(0).ToString() Then
                         Label2.Text = .petunjuk.Rows(i).Item(1).ToString()
                     End If
 
@@ -88,22 +88,22 @@ Public Class petunjuk
             With Ds_petunjuk1
                 OleDbDataAdapter1.Fill(Ds_petunjuk1)
                 Dim i As Integer
-                Dim def As Integer
+                Dim state As Integer
                 For i = 0 To .petunjuk.Rows.Count - 1
                     ' The current step is found by its shown text, so if two steps share a text
                     ' the last match wins; its column 2 gives the next state.
                     If Label2.Text = .petunjuk.Rows(i).Item(1).ToString() Then
-                        def = .petunjuk.Rows(i).Item(2).ToString()
+                        state = .petunjuk.Rows(i).Item(2).ToString()
                     End If
                 Next
                 For i = 0 To .petunjuk.Rows.Count - 1
-                    If def = .petunjuk.Rows(i).Item(0).ToString() Then
+                    If state = .petunjuk.Rows(i).Item(0).ToString() Then
                         Label2.Text = .petunjuk.Rows(i).Item(1).ToString()
                         PictureBox1.ImageLocation = .petunjuk.Rows(i).Item(4).ToString()
                     End If
                 Next
                 ' State 5 is the last step; once it is shown, the next click fades out instead.
-                If def = 5 Then
+                If state = 5 Then
                     Button4.Text = "Selesai"
                 End If
             End With
