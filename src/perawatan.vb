@@ -29,11 +29,10 @@ Public Class perawatan
 
     Private Sub perawatan_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
         If IsFormBeingDragged Then
-            Dim temp As Point = New Point
+            Dim temp As Point
             temp.X = Me.Location.X + (e.X - MouseDownX)
             temp.Y = Me.Location.Y + (e.Y - MouseDownY)
             Me.Location = temp
-            temp = Nothing
         End If
     End Sub
     ''' <summary>
@@ -78,7 +77,7 @@ Public Class perawatan
                     OleDbDataAdapter1.Fill(Ds_perawatan1)
                     For Counter = 0 To .perawatan.Rows.Count - 1
                         ' State 1 is the first tip.
-                        If state = CDbl(Ds_perawatan1.perawatan.Rows(Counter).Item(0).ToString) Then
+                        If state = Ds_perawatan1.perawatan.Rows(Counter).Item(0).ToString Then
                             Label1.Text = Ds_perawatan1.perawatan.Rows(Counter).Item(1).ToString
                             Label2.Text = Ds_perawatan1.perawatan.Rows(Counter).Item(2).ToString
                         End If
@@ -108,7 +107,7 @@ Public Class perawatan
                 If Label2.Text = Ds_perawatan1.perawatan.Rows(Counter).Item(2).ToString Then state = Ds_perawatan1.perawatan.Rows(Counter).Item(4).ToString
             Next
             For Counter = 0 To .perawatan.Rows.Count - 1
-                If state = CDbl(Ds_perawatan1.perawatan.Rows(Counter).Item(0).ToString) Then
+                If state = Ds_perawatan1.perawatan.Rows(Counter).Item(0).ToString Then
                     Label1.Text = Ds_perawatan1.perawatan.Rows(Counter).Item(1).ToString
                     Label2.Text = Ds_perawatan1.perawatan.Rows(Counter).Item(2).ToString
                 End If
@@ -205,7 +204,7 @@ Public Class perawatan
                 If Label2.Text = Ds_perawatan1.perawatan.Rows(Counter).Item(2).ToString Then state = Ds_perawatan1.perawatan.Rows(Counter).Item(3).ToString
             Next
             For Counter = 0 To .perawatan.Rows.Count - 1
-                If state = CDbl(Ds_perawatan1.perawatan.Rows(Counter).Item(0).ToString) Then
+                If state = Ds_perawatan1.perawatan.Rows(Counter).Item(0).ToString Then
                     Label1.Text = Ds_perawatan1.perawatan.Rows(Counter).Item(1).ToString
                     Label2.Text = Ds_perawatan1.perawatan.Rows(Counter).Item(2).ToString
                 End If

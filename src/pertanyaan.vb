@@ -35,7 +35,6 @@ Public Class pertanyaan
             tempPoint.X = Me.Location.X + (e.X - MouseDownX)
             tempPoint.Y = Me.Location.Y + (e.Y - MouseDownY)
             Me.Location = tempPoint
-            tempPoint = Nothing
         End If
     End Sub
 

@@ -23,13 +23,11 @@ Public Class petunjuk
     Private Sub petunjuk_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         If IsFormBeingDragged Then
             Dim temp As Point
-            temp = New Point
             ' e is form-relative, so adding the movement since the press keeps the grab point
             ' under the cursor.
             temp.X = Me.Location.X + (e.X - MouseDownX)
             temp.Y = Me.Location.Y + (e.Y - MouseDownY)
             Me.Location = temp
-            temp = Nothing
         End If
     End Sub
 
